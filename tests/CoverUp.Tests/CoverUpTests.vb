@@ -25,19 +25,23 @@ Public Class BackgroundImageTests
     Private Const Title = "Set Background Image"
 
     <Fact>
-    Sub Chosen_picture_becomes_the_stretched_background()
+    Sub Chosen_picture_becomes_the_stretched_background_and_Cancel_changes_nothing()
         Dim file = IO.Path.GetTempFileName() & ".png"
         Using picture As New Bitmap(3, 2)
             picture.Save(file, Imaging.ImageFormat.Png)
         End Using
         Click(Window.SetBackgroundImageToolStripMenuItem)
         Answer(Title, "Open", file)
-        Assert.Equal(New Size(3, 2), Ui(Function() Window.BackgroundImage.Size))
+        Dim chosen = Ui(Function() Window.BackgroundImage)
+        Assert.Equal(New Size(3, 2), chosen.Size)
         Assert.Equal(ImageLayout.Stretch, Window.BackgroundImageLayout)
+        Click(Window.SetBackgroundImageToolStripMenuItem)
+        Answer(Title, "Cancel")
+        Assert.Same(chosen, Ui(Function() Window.BackgroundImage))
     End Sub
 
     <Fact>
-    Sub Not_an_image_shows_ERROR_and_Cancel_changes_nothing()
+    Sub Not_an_image_shows_ERROR_and_the_background_stays()
         Dim file = IO.Path.GetTempFileName() & ".png"
         IO.File.WriteAllText(file, "not a picture")
         Dim before As New Bitmap(1, 1)
@@ -45,9 +49,6 @@ Public Class BackgroundImageTests
         Click(Window.SetBackgroundImageToolStripMenuItem)
         Answer(Title, "Open", file)
         Answer("ERROR", "OK")
-        Assert.Same(before, Ui(Function() Window.BackgroundImage))
-        Click(Window.SetBackgroundImageToolStripMenuItem)
-        Answer(Title, "Cancel")
         Assert.Same(before, Ui(Function() Window.BackgroundImage))
     End Sub
 
