@@ -166,8 +166,10 @@ Public Class SizingTests
         Return Ui(Function() Window.Bounds)
     End Function
 
+    ''' <summary>Sets the window's bounds and waits until the window manager has moved it there.</summary>
     Private Sub Place(where As Rectangle)
         Ui(Sub() Window.Bounds = where)
+        WaitFor(Function() Ui(Function() where.Contains(Window.RectangleToScreen(Window.ClientRectangle))))
     End Sub
 
     <Fact>
@@ -208,10 +210,13 @@ Public Class SizingTests
     End Sub
 
     <Fact>
-    Sub Label_moves_the_window_keeping_the_cursors_offset()
+    Sub Label_moves_the_window_keeping_the_cursors_offset_until_release()
         Place(New Rectangle(100, 100, 400, 400))
         Dim grip = Ui(Function() Window.Label1.PointToScreen(New Point(Window.Label1.Width \ 2, Window.Label1.Height \ 2)))
         Drag(Window.Label1, grip + New Size(50, 60))
+        Assert.Equal(New Point(150, 160), Ui(Function() Window.Location))
+        Ui(Sub() Cursor.Position = grip)
+        Thread.Sleep(100)
         Assert.Equal(New Point(150, 160), Ui(Function() Window.Location))
     End Sub
 End Class
