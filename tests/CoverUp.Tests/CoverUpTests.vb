@@ -67,12 +67,7 @@ Public Class BackgroundTextTests
 
     Private Function Dialog() As CoverUp.SetText
         Click(Window.SetBackgroundTextToolStripMenuItem)
-        Dim shown As CoverUp.SetText = Nothing
-        WaitFor(Function()
-                    shown = Ui(Function() Application.OpenForms.OfType(Of CoverUp.SetText)().FirstOrDefault(Function(f) f.Visible))
-                    Return shown IsNot Nothing
-                End Function)
-        Return shown
+        Return Shown(Of CoverUp.SetText)()
     End Function
 
     <Fact>
@@ -149,7 +144,7 @@ Public Class ToolbarAndSettingsTests
                Assert.Equal(Cursors.Default, Window.Label1.Cursor)
            End Sub)
         Dim before = Ui(Function() Window.Location)
-        Drag(Window.Label1, Ui(Function() before + New Size(300, 200)))
+        Drag(Window.Label1, before + New Size(300, 200))
         Assert.Equal(before, Ui(Function() Window.Location))
         Ui(Sub()
                Window.EasySizingToolStripMenuItem.PerformClick()

@@ -44,16 +44,22 @@ Public MustInherit Class ProgramTest
         Window.BeginInvoke(New Action(AddressOf item.PerformClick))
     End Sub
 
+    ''' <summary>Waits until the program shows a window of type T (titled title, if given) and returns it.</summary>
+    Protected Function Shown(Of T As Form)(Optional title As String = Nothing) As T
+        Dim found As T = Nothing
+        WaitFor(Function()
+                    found = Ui(Function() Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible AndAlso (title Is Nothing OrElse f.Text = title)))
+                    Return found IsNot Nothing
+                End Function)
+        Return found
+    End Function
+
     ''' <summary>
     ''' Answers the dialog or message box titled title as a user would: types fileName, if given,
     ''' into the file name box, presses button and waits until the box is gone.
     ''' </summary>
     Protected Sub Answer(title As String, button As String, Optional fileName As String = Nothing)
-        Dim box As Form = Nothing
-        WaitFor(Function()
-                    box = Ui(Function() Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Text = title AndAlso f.Visible))
-                    Return box IsNot Nothing
-                End Function)
+        Dim box = Shown(Of Form)(title)
         Ui(Sub()
                Dim all = Controls(box)
                If fileName IsNot Nothing Then
