@@ -6,7 +6,9 @@ Public Class Form1
         Try 'Show the Set Image File Dialog
             If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
                 'Make set image file to the user's chosen image
+                Dim OldImage As System.Drawing.Image = Me.BackgroundImage
                 Me.BackgroundImage = New System.Drawing.Bitmap(OpenFileDialog1.FileName)
+                If OldImage IsNot Nothing Then OldImage.Dispose()
             End If
 
         Catch ex As Exception 'If there is an error, show message box with error
@@ -24,7 +26,9 @@ Public Class Form1
 
     Private Sub ClearImageToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ClearImageToolStripMenuItem.Click
 
+        Dim OldImage As System.Drawing.Image = Me.BackgroundImage
         Me.BackgroundImage = Nothing
+        If OldImage IsNot Nothing Then OldImage.Dispose()
 
     End Sub
 
