@@ -139,11 +139,11 @@ Public Class Form1
         ElseIf SizeMode = "all" Then
             ' The cursor-to-corner offset from mouse down is kept, so the form moves without
             ' jumping to the cursor.
-            Dim MoldedX As Integer = CurXWCed - LeftWCed
-            Dim MoldedY As Integer = CurYWCed - TopWCed
+            Dim OffsetX As Integer = CurXWCed - LeftWCed
+            Dim OffsetY As Integer = CurYWCed - TopWCed
 
-            Me.Top = Windows.Forms.Cursor.Position.Y - MoldedY
-            Me.Left = Windows.Forms.Cursor.Position.X - MoldedX
+            Me.Top = Windows.Forms.Cursor.Position.Y - OffsetY
+            Me.Left = Windows.Forms.Cursor.Position.X - OffsetX
         End If
 
     End Sub
